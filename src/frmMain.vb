@@ -34,10 +34,10 @@ Public Class frmMain
 
 
         ' Set progress bar max value here
-        pbRun.Maximum = Ln - 1
+        pbRun.Maximum = Ln
         ' work out what To make the modulo here
         ' Roughly, 1000 modulo is good For 50K+ files
-        ModLN = Math.Log10(Ln)
+        ModLN = Math.Log10(Math.Max(Ln, 1))
         ' Log10 is rounded to an Integer. Example: 50,000 characters gives 4.70, rounded to 5, so
         ' DoEvents runs every 100 characters.
         ModLN = Math.Pow(10, ModLN - 3)
@@ -45,7 +45,7 @@ Public Class frmMain
         If ModLN < 1 Then
             ModLN = 1
         End If
-        For II = 1 To Ln - 1
+        For II = 1 To Ln
             ' track progress of line count
             ' Read character from string to get count of loop
 

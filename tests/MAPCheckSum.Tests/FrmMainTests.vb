@@ -9,9 +9,9 @@ Public Class FrmMainTests
         "0", "0", "0", "0", "0", "0", "0", "0",
         "1", "11111", "9 9 9"}
 
-    Private Shared Sub RunMap(ByVal form As frmMain, ByVal lines As String())
+    Private Shared Sub RunMap(ByVal form As frmMain, ByVal lines As String(), Optional ByVal ending As String = vbCrLf)
         Dim path As String = System.IO.Path.GetTempFileName()
-        File.WriteAllText(path, String.Join(vbCrLf, lines) & vbCrLf)
+        File.WriteAllText(path, String.Join(vbCrLf, lines) & ending)
         form.txtFileName.Text = path
         form.btnRun.PerformClick()
         File.Delete(path)
@@ -50,6 +50,10 @@ Public Class FrmMainTests
             Assert.Equal("580", form.txtGenSum.Text)
             Assert.Equal("2139", form.txtCheckSum.Text)
             AssertGoodMapMarks(form)
+
+            ' The last character counts too when no line break follows it.
+            RunMap(form, GoodMap, "")
+            Assert.Equal("580", form.txtGenSum.Text)
         End Using
     End Sub
 
