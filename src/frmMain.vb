@@ -24,7 +24,13 @@ Public Class frmMain
         ' load contents of user defined file into string text variable
 
 
-        Dim sText2 As String = My.Computer.FileSystem.ReadAllText(sText)
+        Dim sText2 As String
+        Try
+            sText2 = My.Computer.FileSystem.ReadAllText(sText)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         Ln = Len(sText2)
         Me.lblFileSize.Text = Ln.ToString
         For II = 1 To 12

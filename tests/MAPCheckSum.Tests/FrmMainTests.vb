@@ -58,6 +58,28 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Public Sub RunReportsAFileItCannotReadAndKeepsTheWindow()
+        Using form As New frmMain
+            form.Show()
+            Dim messages As Integer = 0
+            Using closer As New Timer With {.Interval = 100}
+                AddHandler closer.Tick,
+                    Sub()
+                        For Each shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                            messages += 1
+                            shown.Close()
+                        Next
+                    End Sub
+                closer.Start()
+                form.txtFileName.Text = ""
+                form.btnRun.PerformClick()
+            End Using
+            Assert.Equal(1, messages)
+            Assert.False(form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CloseClosesTheWindow()
         Dim form As New frmMain
         form.Show()
