@@ -7,17 +7,17 @@ Public Class frmMain
         Dim AscCodeDec As Integer
         Dim Ch As String
         Dim Ln As Integer = 0
-        Dim TestN As Integer
+        Dim MapHeight As Integer
         Dim ModLN As Integer
         Dim LineCount As Integer = 1
-        Dim Row As Integer = 0
-        Dim CountData As Integer
+        Dim Sum As Integer = 0
+        Dim MapWidth As Integer
         Dim TestData As Boolean = False
-        Dim DataLine As Integer = 0
+        Dim Section As Integer = 0
         Dim DataItem As Integer = 0
         Dim Cols As Integer = 0
-        Dim CHKSM As Integer
-        Dim strVersion As String = ""
+        Dim VersionNumber As Integer
+        Dim strSize As String = ""
         Dim sText As String
 
         sText = txtFileName.Text
@@ -63,46 +63,46 @@ Public Class frmMain
             Select Case LineCount
                 Case 1
                     If AscCodeDec > 32 Then
-                        CHKSM = Convert.ToInt32(Ch)
+                        VersionNumber = Convert.ToInt32(Ch)
                         Me.lblVersion.Text = Ch
                     End If
                 Case 2
-                    strVersion = strVersion & Ch
+                    strSize = strSize & Ch
                     If Ch = " " Then
 
-                        CountData = Convert.ToInt32(strVersion)
-                        strVersion = ""
+                        MapWidth = Convert.ToInt32(strSize)
+                        strSize = ""
                     ElseIf AscCodeDec = 13 Then
-                        TestN = Convert.ToInt32(strVersion)
-                        Me.lblMapSize.Text = CountData.ToString & "  x " & TestN.ToString
+                        MapHeight = Convert.ToInt32(strSize)
+                        Me.lblMapSize.Text = MapWidth.ToString & "  x " & MapHeight.ToString
                         ' Seeds the sum with W*H + W + H from the header. Example: "10 8" gives 80
                         ' + 10 + 8 = 98.
-                        Row = CountData * TestN + CountData + TestN
+                        Sum = MapWidth * MapHeight + MapWidth + MapHeight
                     End If
 
                 Case 3
                 ' SKIP
                 Case Is >= 4
-                    If LineCount > 3 And LineCount < 4 + TestN Then
+                    If LineCount > 3 And LineCount < 4 + MapHeight Then
 
                         ' data mode #1
 
-                        Select Case DataLine
+                        Select Case Section
                             Case Is = 1
                             Case Else
-                                DataLine = 1
+                                Section = 1
                                 DataItem = 0
                                 ckbSection1.Checked = True
                                 ckbSection1.ForeColor = Color.Black
                         End Select
-                    ElseIf LineCount >= 4 + TestN And LineCount < 4 + (2 * TestN) Then
+                    ElseIf LineCount >= 4 + MapHeight And LineCount < 4 + (2 * MapHeight) Then
 
                         ' data mode #2
 
-                        Select Case DataLine
+                        Select Case Section
                             Case Is = 2
                             Case Else
-                                DataLine = 2
+                                Section = 2
                                 DataItem = 0
                                 ckbSection2.Checked = True
                                 ckbSection2.ForeColor = Color.Black
@@ -110,39 +110,39 @@ Public Class frmMain
                         End Select
                     ElseIf TestData = True And AscCodeDec > 20 Then
 
-                        ' Marks the finished section dark red when more than TestN + 1 line ends
+                        ' Marks the finished section dark red when more than MapHeight + 1 line ends
                         ' were counted in it.
-                        If DataItem > (TestN + 1) Then
-                            Call SetCheckBoxForeColor(DataLine, Color.DarkRed)
+                        If DataItem > (MapHeight + 1) Then
+                            Call SetCheckBoxForeColor(Section, Color.DarkRed)
                         End If
                         TestData = False
 
 
                         ' A section's first printable character decides its state. "1" marks it
-                        ' present and reads TestN lines. Anything else marks it absent in blue and
+                        ' present and reads MapHeight lines. Anything else marks it absent in blue and
                         ' leaves TestData set, so the next printable character opens the following
                         ' section.
                         If Ch = "1" Then
                             DataItem = 0
                             Cols = 0
-                            DataLine = DataLine + 1
-                            If DataLine > 2 Then
-                                Call SetCheckBox(DataLine, True)
-                                Call SetCheckBoxForeColor(DataLine, Color.Black)
+                            Section = Section + 1
+                            If Section > 2 Then
+                                Call SetCheckBox(Section, True)
+                                Call SetCheckBoxForeColor(Section, Color.Black)
                             End If
 
                         Else
-                            DataLine = DataLine + 1
+                            Section = Section + 1
                             DataItem = 0
                             ' Only 12 section check boxes exist. Leaving here also ends the
                             ' checksum scan.
-                            If DataLine > 12 Then
+                            If Section > 12 Then
                                 Exit For
                             End If
                             TestData = True
-                            If DataLine > 2 Then
-                                Call SetCheckBox(DataLine, False)
-                                Call SetCheckBoxForeColor(DataLine, Color.Blue)
+                            If Section > 2 Then
+                                Call SetCheckBox(Section, False)
+                                Call SetCheckBoxForeColor(Section, Color.Blue)
 
 
                             End If
@@ -157,51 +157,51 @@ Public Class frmMain
                 pbRun.Value = II
                 ' Once more line ends than the map height have passed in a section, the next
                 ' printable character starts the next section.
-                If DataItem > TestN Then
+                If DataItem > MapHeight Then
                     TestData = True
                 End If
-            ElseIf DataItem = 0 And DataLine > 2 Then
+            ElseIf DataItem = 0 And Section > 2 Then
 
             ElseIf AscCodeDec = 13 Then
-                ' Every data line must hold exactly CountData characters above code 20, counted up
+                ' Every data line must hold exactly MapWidth characters above code 20, counted up
                 ' to its CR.
-                If Not Cols = CountData And DataLine > 0 And DataLine < 13 Then
-                    Call SetCheckBoxForeColor(DataLine, Color.Red)
+                If Not Cols = MapWidth And Section > 0 And Section < 13 Then
+                    Call SetCheckBoxForeColor(Section, Color.Red)
                 End If
                 Cols = 0
             Else
-                Select Case DataLine
+                Select Case Section
                     Case Is = 1
                         ' Terrain letters add fixed weights. A space adds nothing, and any other
                         ' character subtracts 1.
                         Select Case Ch
                             Case Is = "f"
-                                Row = Row + 2
+                                Sum = Sum + 2
                             Case Is = "d"
-                                Row = Row + 6
+                                Sum = Sum + 6
                             Case Is = "o"
-                                Row = Row + 3
+                                Sum = Sum + 3
                             Case Is = "r"
-                                Row = Row + 7
+                                Sum = Sum + 7
                             Case Is = "s"
-                                Row = Row + 4
+                                Sum = Sum + 4
                             Case Is = "w"
-                                Row = Row + 1
+                                Sum = Sum + 1
                             Case Is = "t"
-                                Row = Row + 5
+                                Sum = Sum + 5
                             Case Is = " "
                             Case Is = "x"
-                                Row = Row - 1
+                                Sum = Sum - 1
                             Case Else
-                                Row = Row - 1
+                                Sum = Sum - 1
                         End Select
                     Case 3 To 12
                         ' Sections 3 to 12 add each character's code minus 32, so "5" adds 21.
                         ' Section 2 adds nothing.
                         If AscCodeDec >= 32 Then
-                            Row = Row + (AscCodeDec - 32)
+                            Sum = Sum + (AscCodeDec - 32)
                         Else
-                            Row = Row
+                            Sum = Sum
                         End If
                 End Select
                 If II Mod ModLN = 0 Then
@@ -211,10 +211,10 @@ Public Class frmMain
 
 
         Next
-        Me.txtGenSum.Text = Row.ToString
+        Me.txtGenSum.Text = Sum.ToString
         ' This is the fixed offset shown on the Corinth game option. Example: raw 98 gives 1657.
-        Row = Row + 1559
-        Me.txtCheckSum.Text = Row.ToString
+        Sum = Sum + 1559
+        Me.txtCheckSum.Text = Sum.ToString
         pbRun.Value = pbRun.Maximum
 
 
