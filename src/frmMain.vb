@@ -18,20 +18,20 @@ Public Class frmMain
         Dim Cols As Integer = 0
         Dim VersionNumber As Integer
         Dim strSize As String = ""
-        Dim sText As String
+        Dim sFileName As String
 
-        sText = txtFileName.Text
+        sFileName = txtFileName.Text
         ' load contents of user defined file into string text variable
 
 
-        Dim sText2 As String
+        Dim sMapText As String
         Try
-            sText2 = My.Computer.FileSystem.ReadAllText(sText)
+            sMapText = My.Computer.FileSystem.ReadAllText(sFileName)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        Ln = Len(sText2)
+        Ln = Len(sMapText)
         Me.lblFileSize.Text = Ln.ToString
         For II = 1 To 12
             Call SetCheckBox(II, False)
@@ -55,7 +55,7 @@ Public Class frmMain
             ' track progress of line count
             ' Read character from string to get count of loop
 
-            Ch = Mid(sText2, II, 1)
+            Ch = Mid(sMapText, II, 1)
             AscCodeDec = Asc(Ch)
             If AscCodeDec > 20 Then
                 Cols = Cols + 1
@@ -240,7 +240,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub SetCheckBoxForeColor(ByVal iItem As Integer, ByVal sColor As System.Drawing.Color)
+    Private Sub SetCheckBoxForeColor(ByVal iItem As Integer, ByVal clrColor As System.Drawing.Color)
 
         Dim ctrl As Control
         Dim ckb As CheckBox
@@ -252,26 +252,26 @@ Public Class frmMain
             iTmp = Convert.ToInt32(sTmp)
             If iItem = iTmp AndAlso TypeOf ctrl Is CheckBox Then
                 ckb = DirectCast(ctrl, CheckBox)
-                ckb.ForeColor = sColor
+                ckb.ForeColor = clrColor
             End If
         Next ctrl
 
     End Sub
 
-    Private Sub cmdBrowse_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
-        Dim sTmpFileName As New OpenFileDialog
+    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
+        Dim dlgOpen As New OpenFileDialog
 
         ' Set the various attributes of the OpenFileDialog
-        sTmpFileName.InitialDirectory = "."
-        sTmpFileName.Filter = "All Files (*.*)|*.*|Map Files (*.map)|*.map"
+        dlgOpen.InitialDirectory = "."
+        dlgOpen.Filter = "All Files (*.*)|*.*|Map Files (*.map)|*.map"
         ' 2 = file(*.map),1 = file(*.*)
-        sTmpFileName.FilterIndex = 2
-        sTmpFileName.RestoreDirectory = True
+        dlgOpen.FilterIndex = 2
+        dlgOpen.RestoreDirectory = True
 
         ' Show the dialog and get result. 
-        If sTmpFileName.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            If Dir(sTmpFileName.FileName) <> "" Then
-                txtFileName.Text = sTmpFileName.FileName
+        If dlgOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            If Dir(dlgOpen.FileName) <> "" Then
+                txtFileName.Text = dlgOpen.FileName
             Else
                 MsgBox("File not Found: ", MsgBoxStyle.Critical)
             End If
