@@ -200,8 +200,6 @@ Public Class frmMain
                         ' Section 2 adds nothing.
                         If AscCodeDec >= 32 Then
                             Sum = Sum + (AscCodeDec - 32)
-                        Else
-                            Sum = Sum
                         End If
                 End Select
                 If II Mod ModLN = 0 Then
